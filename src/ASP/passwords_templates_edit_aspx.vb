@@ -23,11 +23,6 @@ Namespace ASP
         ''' </summary>
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlCustomizeFieldsPage() As Telerik.Web.UI.RadPageView
-            ' Left unset until the very end, when it receives pageView after every child and the
-            ' trace array are in place. If any builder throws, the exception leaves the method and
-            ' nothing is returned through this variable, though CustomizeFieldsPage will already
-            ' point at the partly filled page view.
-            Dim result As Telerik.Web.UI.RadPageView
             ' A fresh RadPageView starts with an empty Controls collection and no ID. Everything
             ' that later appears inside the tab is added to this one instance below.
             Dim pageView As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
@@ -916,12 +911,11 @@ Namespace ASP
             ' child is attached. Moving the call earlier would pass a page view with fewer
             ' children.
             Me.__PageInspector_SetTraceData(traceData)
-            ' result receives the same instance already stored in CustomizeFieldsPage, so the
-            ' caller and the field refer to one object.
-            result = pageView
-            ' The returned page view is never Nothing, because it comes from the New at the top of
-            ' the method; a failure in any builder throws before this line is reached.
-            Return result
+            ' The caller gets the same instance already stored in CustomizeFieldsPage, so the
+            ' caller and the field refer to one object. It is never Nothing, because it comes from
+            ' the New at the top of the method; a failure in any builder throws before this line is
+            ' reached, though CustomizeFieldsPage will already point at the partly filled page view.
+            Return pageView
         End Function
 
     End Class
