@@ -10,7 +10,7 @@ Namespace ASP
             Dim form As HtmlForm = New HtmlForm()
             form.ID = "form1"
             form.Controls.Add(__BuildControlCustomizeFieldsPage())
-            Dim parser As IParserAccessor = CType(Me, IParserAccessor)
+            Dim parser As IParserAccessor = Me
             parser.AddParsedSubObject(New LiteralControl("<!DOCTYPE html><html><head><title>Customize Fields</title></head><body>"))
             parser.AddParsedSubObject(form)
             parser.AddParsedSubObject(New LiteralControl("</body></html>"))
